@@ -1,0 +1,510 @@
+Imports System.Math
+Imports System.IO
+
+Imports System.Drawing.SystemIcons
+Imports System.Data
+Imports Microsoft.Win32
+
+
+Partial Public Class frmUSB
+    Inherits System.Windows.Forms.Form
+
+
+
+    Function dec2baseN(ByVal value, ByVal outBase) As String
+        'this method calculates the number system with base 2-10, 16, 32, 36 from a
+        'decimal number 
+        Dim tmp, outStr
+        ' The body runs before the test, so a value of 0 still yields "0".
+        Do
+            ' Digits come out least significant first, which is why the result is reversed at the
+            ' end.
+            tmp = value Mod outBase
+            value = Int(value / outBase)
+            ' Remainders of 10 and up become letters, so base 36 reaches Z for 35. Example: 26 in
+            ' base 16 gives remainder 10 ("A") then 1, stored as "A1" and returned as "1A".
+            If tmp >= 10 Then tmp = Chr(Asc("A") + (tmp - 10))
+            outStr = outStr & CStr(tmp)
+        Loop While value <> 0
+        dec2baseN = StrReverse(outStr)
+    End Function
+
+    Function baseN2dec(ByVal value, ByVal inBase) As String
+        'this method calculates the decimal number from a number system with base 
+        '2-10, 16, 32, 36
+        Dim tmp, outDec, i, digit
+        ' Reversing puts the least significant digit at position 0, matching inBase ^ i; UCase
+        ' lets lowercase letters decode like capitals.
+        tmp = StrReverse(UCase(value))
+
+        For i = 0 To Len(tmp) - 1
+            digit = Mid(tmp, i + 1, 1)
+            If Not IsNumeric(digit) Then
+                ' Letters count from "A" = 10 upward. Example: "1A" in base 16 is 10 * 1 + 1 * 16
+                ' = 26.
+                outDec = outDec + (Asc(digit) - 65 + 10) * (inBase ^ i)
+            Else
+                outDec = outDec + (inBase ^ i) * CInt(digit)
+            End If
+        Next
+        ' An empty input never enters the loop, so outDec is still unset here and the result is
+        ' Nothing.
+        baseN2dec = outDec
+    End Function
+
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If CheckBox1.Checked = True Then
+            ' ramppause and increments can be edited only while CheckBox1 is checked.
+            ramppause.Enabled = True
+            increments.Enabled = True
+        Else
+            ramppause.Enabled = False
+            increments.Enabled = False
+        End If
+    End Sub
+
+
+    Private Sub play_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim answer As Object
+        If TextBox40.Text = "Un-Plugged" Then
+            MsgBox("The Coil Winder does not seem to be connected to the USB Port")
+            ' The jump comes before GroupBox13 is disabled, so skipping the re-enable below leaves
+            ' nothing locked.
+            GoTo guessit
+        End If
+
+        replytype = 1
+        countup = 0
+        ' Button12 is enabled only while this routine runs; every exit path reaches guessit, which
+        ' disables it again.
+        Button12.Enabled = True
+
+
+        bit0value = "1"
+        bit1value = "0"
+        bit2value = "0"
+        bit3value = "0"
+        bit4value = "0"
+        bit5value = "0"
+        bit6value = "0"
+        bit7value = "0"
+        ypulses.Text = "0"
+        tempwirecalc = 0.0125
+        windings = 0
+
+        ' X pulses are 0.0125 divided by stepmm, padded to five digits; with stepmm 0.0025 this
+        ' gives "00005".
+        xpulses.Text = Format(tempwirecalc / Val(stepmm.Text), "00000")
+        basespeed.Text = "5000"
+
+
+        calcit()
+        sendit()
+        TextBox3.Text = 13.3333333328
+        basespeed.Text = 10
+
+        ' GroupBox13 stays disabled until either answer of the prompt falls through to the
+        ' re-enable below.
+        GroupBox13.Enabled = False
+
+        ' Set the message box MessageBoxButtons.
+        answer = MessageBox.Show("Please make sure that there is no wire in the feeder and no bobbin on the mount. Are you sure you want to proceed ?", "***** Warning *****", MessageBoxButtons.YesNo)
+
+        ' Check to see which button the user clicked.
+        If answer = DialogResult.No Then
+            ' No button was clicked, so don't send anything.
+        ElseIf answer = DialogResult.Yes Then
+            ' Only bits 5 and 6 are set for the speed stages; bit 0 from the first command is
+            ' cleared here.
+            bit0value = "0"
+            bit1value = "0"
+            bit2value = "0"
+            bit3value = "0"
+            bit4value = "0"
+            bit5value = "1"
+            bit6value = "1"
+            bit7value = "0"
+
+            ' X stays at zero steps and zero speed through all five stages below, so only the Y
+            ' axis is commanded.
+            xpulses.Text = "0"
+            X_Speed.Text = "0"
+
+            'Bit 0 = EnableA / Bit 1 = EnableB / Bit 2 = DirA / Bit 3 = DirB / Bit 4 = HomeA / Bit 5 = HomeB / Bit 6 = Fire A / Bit 7 = Fire B
+            ypulses.Text = Val(TextBox9.Text)  ' for rpm and time
+            Y_speed.Text = Val(f1.Text) * Val(TextBox10.Text)
+
+            ' The raw Y frequency is Y_speed * 2251800 / 65536; for a Y_speed of 100 that is
+            ' 225180000 / 65536, about 3435.97.
+            f1RAW.Text = Val(Y_speed.Text) * 2251800
+            f1RAW.Text = Val(f1RAW.Text) / 65536
+
+            ' btByte is read right after each LongToBytes call and copied into the named bytes
+            ' before the next call reuses it, so each call and its four copies must stay together
+            ' in this order.
+            LongToBytes(Val(xpulses.Text))
+            XstepByte1 = btByte(0)
+            XstepByte2 = btByte(1)
+            XstepByte3 = btByte(2)
+            XstepByte4 = btByte(3)
+
+            LongToBytes(Val(ypulses.Text))
+            YstepByte1 = btByte(0)
+            YstepByte2 = btByte(1)
+            YstepByte3 = btByte(2)
+            YstepByte4 = btByte(3)
+
+            LongToBytes(Val(X_Speed.Text))
+            XFreqByte1 = btByte(0)
+            XFreqByte2 = btByte(1)
+            XFreqByte3 = btByte(2)
+            XFreqByte4 = btByte(3)
+
+            LongToBytes(Val(f1RAW.Text))
+            YFreqByte1 = btByte(0)
+            YFreqByte2 = btByte(1)
+            YFreqByte3 = btByte(2)
+            YFreqByte4 = btByte(3)
+            ' commanddone is cleared only once, before the first of the five stages.
+            commanddone = 0
+            sendit()
+            GBRPM.Text = "0000"
+
+            Y_speed.Text = Val(f2.Text) * Val(TextBox10.Text)
+            f2RAW.Text = Val(Y_speed.Text) * 2251800
+            f2RAW.Text = Val(f2RAW.Text) / 65536
+
+            LongToBytes(Val(xpulses.Text))
+            XstepByte1 = btByte(0)
+            XstepByte2 = btByte(1)
+            XstepByte3 = btByte(2)
+            XstepByte4 = btByte(3)
+
+            LongToBytes(Val(ypulses.Text))
+            YstepByte1 = btByte(0)
+            YstepByte2 = btByte(1)
+            YstepByte3 = btByte(2)
+            YstepByte4 = btByte(3)
+
+            LongToBytes(Val(X_Speed.Text))
+            XFreqByte1 = btByte(0)
+            XFreqByte2 = btByte(1)
+            XFreqByte3 = btByte(2)
+            XFreqByte4 = btByte(3)
+
+            LongToBytes(Val(f2RAW.Text))
+            YFreqByte1 = btByte(0)
+            YFreqByte2 = btByte(1)
+            YFreqByte3 = btByte(2)
+            YFreqByte4 = btByte(3)
+
+
+            sendit()
+            GBRPM.Text = "0000"
+
+            Y_speed.Text = Val(f3.Text) * Val(TextBox10.Text)
+            f3RAW.Text = Val(Y_speed.Text) * 2251800
+            f3RAW.Text = Val(f3RAW.Text) / 65536
+
+            LongToBytes(Val(xpulses.Text))
+            XstepByte1 = btByte(0)
+            XstepByte2 = btByte(1)
+            XstepByte3 = btByte(2)
+            XstepByte4 = btByte(3)
+
+            LongToBytes(Val(ypulses.Text))
+            YstepByte1 = btByte(0)
+            YstepByte2 = btByte(1)
+            YstepByte3 = btByte(2)
+            YstepByte4 = btByte(3)
+
+            LongToBytes(Val(X_Speed.Text))
+            XFreqByte1 = btByte(0)
+            XFreqByte2 = btByte(1)
+            XFreqByte3 = btByte(2)
+            XFreqByte4 = btByte(3)
+
+            LongToBytes(Val(f3RAW.Text))
+            YFreqByte1 = btByte(0)
+            YFreqByte2 = btByte(1)
+            YFreqByte3 = btByte(2)
+            YFreqByte4 = btByte(3)
+
+            sendit()
+            GBRPM.Text = "0000"
+
+            Y_speed.Text = Val(f4.Text) * Val(TextBox10.Text)
+            f4RAW.Text = Val(Y_speed.Text) * 2251800
+            f4RAW.Text = Val(f4RAW.Text) / 65536
+
+            LongToBytes(Val(xpulses.Text))
+            XstepByte1 = btByte(0)
+            XstepByte2 = btByte(1)
+            XstepByte3 = btByte(2)
+            XstepByte4 = btByte(3)
+
+            ' This fourth stage sends 100 fewer Y steps than the other four stages.
+            LongToBytes(Val(ypulses.Text - 100))
+            YstepByte1 = btByte(0)
+            YstepByte2 = btByte(1)
+            YstepByte3 = btByte(2)
+            YstepByte4 = btByte(3)
+
+            LongToBytes(Val(X_Speed.Text))
+            XFreqByte1 = btByte(0)
+            XFreqByte2 = btByte(1)
+            XFreqByte3 = btByte(2)
+            XFreqByte4 = btByte(3)
+
+            LongToBytes(Val(f4RAW.Text))
+            YFreqByte1 = btByte(0)
+            YFreqByte2 = btByte(1)
+            YFreqByte3 = btByte(2)
+            YFreqByte4 = btByte(3)
+
+            sendit()
+            GBRPM.Text = "0000"
+
+            Y_speed.Text = Val(f5.Text) * Val(TextBox10.Text)
+            f5RAW.Text = Val(Y_speed.Text) * 2251800
+            f5RAW.Text = Val(f5RAW.Text) / 65536
+
+            LongToBytes(Val(xpulses.Text))
+            XstepByte1 = btByte(0)
+            XstepByte2 = btByte(1)
+            XstepByte3 = btByte(2)
+            XstepByte4 = btByte(3)
+
+            LongToBytes(Val(ypulses.Text))
+            YstepByte1 = btByte(0)
+            YstepByte2 = btByte(1)
+            YstepByte3 = btByte(2)
+            YstepByte4 = btByte(3)
+
+            LongToBytes(Val(X_Speed.Text))
+            XFreqByte1 = btByte(0)
+            XFreqByte2 = btByte(1)
+            XFreqByte3 = btByte(2)
+            XFreqByte4 = btByte(3)
+
+            LongToBytes(Val(f5RAW.Text))
+            YFreqByte1 = btByte(0)
+            YFreqByte2 = btByte(1)
+            YFreqByte3 = btByte(2)
+            YFreqByte4 = btByte(3)
+
+            sendit()
+            GBRPM.Text = "0000"
+
+            ' The pause follows the last stage, before the group box is re-enabled.
+            Delay(3000)
+
+
+        End If
+        
+        GroupBox13.Enabled = True
+        
+guessit:
+        Button12.Enabled = False
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SaveBobbin.Show()
+    End Sub
+
+    Public Sub enreg()
+        ' Both lists are cleared first so repeated calls, such as after a delete, do not duplicate
+        ' entries.
+        ComboBox1.Items.Clear()
+        ComboBox2.Items.Clear()
+        ' A missing "created" value means no profile was ever saved, so both lists get only the
+        ' placeholder entry.
+        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\", "created", Nothing) Is Nothing Then
+            ComboBox1.Items.Add("Nothing Saved Yet")
+            ComboBox1.SelectedIndex = 0
+            ComboBox2.Items.Add("Nothing Saved Yet")
+            ComboBox2.SelectedIndex = 0
+        Else
+            Dim rkey As Microsoft.Win32.RegistryKey
+            rkey = Registry.CurrentUser.OpenSubKey("Software\CyvaLor\Mini Coil Winder\")
+            PrintKeys(rkey)
+            rkey.Close()
+        End If
+    End Sub
+
+    Private Sub PrintKeys(ByVal rkey As Microsoft.Win32.RegistryKey)
+        ' regcount records how many profiles were listed; ComboBox1_SelectedIndexChanged reads the
+        ' registry only when it is above 0, since the placeholder is not a subkey.
+        regcount = 0
+        For Each sname As String In rkey.GetSubKeyNames()
+            regcount = regcount + 1
+            ComboBox1.Items.Add(sname)
+            ComboBox2.Items.Add(sname)
+        Next
+
+        If regcount = 0 Then
+            ComboBox1.Items.Add("Nothing Saved Yet")
+            ComboBox2.Items.Add("Nothing Saved Yet")
+            ' With no profiles, wire size, winds and speed fall back to these defaults.
+            GBWireSize1.Text = "0.0250"
+            GBTotalWinds.Text = "400"
+            SpeedGB.Text = "20"
+            ComboBox1.SelectedIndex = 0
+            ComboBox2.SelectedIndex = 0
+        End If
+
+
+    End Sub
+    Sub setit()
+
+
+    End Sub
+
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim answer As Object
+        If ComboBox1.SelectedItem = "Nothing Saved Yet" Then
+            MsgBox("There are no saved items to remove")
+            GoTo bypassit
+        End If
+
+        ' Set the message box MessageBoxButtons.
+        answer = MessageBox.Show("Are you sure you want to delete " & ComboBox1.SelectedItem & " from the list?", "***** Warning *****", MessageBoxButtons.YesNo)
+
+        ' Check to see which button the user clicked.
+        If answer = DialogResult.No Then
+            ' No button was clicked, so exit the subroutine (don't do anything).
+            Exit Sub
+        ElseIf answer = DialogResult.Yes Then
+            'Delete File Here
+            Dim key As Microsoft.Win32.RegistryKey
+            key = Registry.CurrentUser.OpenSubKey("Software\CyvaLor\Mini Coil Winder", True)
+            ' Passing True makes DeleteSubKey throw if the subkey is missing, which the
+            ' placeholder check above avoids for the placeholder entry.
+            key.DeleteSubKey(ComboBox1.SelectedItem, True)
+            key.Close()
+
+            ' Rebuilding the lists recounts regcount; after removing the last profile only the
+            ' placeholder remains.
+            enreg()
+            ComboBox1.SelectedIndex = 0
+            ComboBox2.SelectedIndex = 0
+        End If
+
+bypassit:
+
+    End Sub
+
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If regcount > 0 Then
+            Dim temp As String
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "notes", Nothing)
+            notes.Text = temp
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "WireSize", Nothing)
+            GBWireSize1.Text = temp
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "ACWireSize", Nothing)
+            Bwire.Text = temp
+
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "Winds", Nothing)
+            GBTotalWinds.Text = temp
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "Bobbinheight", Nothing)
+
+            GBBobbinHeight.Text = temp
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "BobbinWidth", Nothing)
+
+            width.Text = temp
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "BobbinLength", Nothing)
+
+            BLength.Text = temp
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "resistance", Nothing)
+
+            resistance.Text = temp
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "ramppause", Nothing)
+
+            ramppause.Text = temp
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "BobbinDirection", Nothing)
+
+            ' Only a stored 0 selects counter-clockwise; any other value selects clockwise.
+            If temp = 0 Then
+                DIRCCW.Checked = True
+            Else
+                DIRCW.Checked = True
+            End If
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "override", Nothing)
+
+            ' override, WireDirection and Pauselayer are tested for exactly 1; any other value
+            ' picks the other option.
+            If temp = 1 Then
+                CheckBox1.Checked = True
+            Else
+                CheckBox1.Checked = False
+            End If
+
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "WireDirection", Nothing)
+
+            If temp = 1 Then
+                WireRight.Checked = True
+            Else
+                RadioButton5.Checked = True
+            End If
+
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "Pauselayer", Nothing)
+
+            If temp = 1 Then
+                PauseCo.Checked = True
+            Else
+                RadioButton7.Checked = True
+            End If
+
+
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "Speed", Nothing)
+
+            SpeedGB.Text = temp
+            ptype.Text = ComboBox1.SelectedItem
+
+        End If
+
+        ' LastSelected is written even when the placeholder is selected, because this line is
+        ' outside the regcount check.
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder", "LastSelected", ComboBox1.SelectedItem)
+        mmtoawg()
+
+    End Sub
+
+    Private Sub ramp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+
+    End Sub
+
+    Private Sub goright()
+
+        bit0value = "1"
+
+        bit2value = "1"
+
+        ' Bits are joined from 7 down to 0, so with only bits 0 and 2 set the string is "00000101"
+        ' and databits is 5.
+        datacalc.Text = bit7value & bit6value & bit5value & bit4value & bit3value & bit2value & bit1value & bit0value
+
+        databits = BinToDec(Val(bit7value) & Val(bit6value) & Val(bit5value) & Val(bit4value) & Val(bit3value) & Val(bit2value) & Val(bit1value) & Val(bit0value))
+
+        TextBox1.Text = databits
+
+
+        ' The first buffer byte is 0 and the command byte follows it.
+        BufferOut(0) = 0
+        BufferOut(1) = CByte(databits)
+
+        hidWriteEx(VendorID, ProductID, BufferOut(0))
+        ' Bit 2 is cleared after the write so later commands built from the bit values do not
+        ' carry it; bit 0 stays set.
+        bit2value = "0"
+
+
+    End Sub
+
+
+End Class
