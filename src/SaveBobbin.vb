@@ -30,7 +30,7 @@ Public Class SaveBobbin
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" + Me.TextBox1.Text, "Bobbinheight", Val(frmUSB.GBBobbinHeight.Text))
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" + Me.TextBox1.Text, "BobbinWidth", Val(frmUSB.width.Text))
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" + Me.TextBox1.Text, "BobbinLength", Val(frmUSB.BLength.Text))
-                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" + Me.TextBox1.Text, "resistance", frmUSB.resistance.Text)
+                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" + Me.TextBox1.Text, "Resistance", frmUSB.resistance.Text)
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" + Me.TextBox1.Text, "notes", frmUSB.notes.Text)
                 ' Check states are stored as 1 or 0 rather than as booleans.
                 If frmUSB.CheckBox1.Checked Then

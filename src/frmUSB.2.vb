@@ -5,7 +5,7 @@ Partial Public Class frmUSB
     Private Const ProductID As Integer = &H853
 
 
-    Dim BufferOut() As Byte
+    Dim BufferOut(64) As Byte
 
     Private replytype, pauseit, stopit, databits, manualmode, pausetype, firmware, counterGB As Object
     Private bit7value, bit6value, bit5value, bit4value, bit3value, bit2value, bit1value, bit0value As String
@@ -63,13 +63,13 @@ Partial Public Class frmUSB
     Friend WithEvents calculatedlayers As System.Windows.Forms.Label
     Friend WithEvents rampeachlayer As System.Windows.Forms.CheckBox
 
-    Private Sub goleft()
+    Private Sub goleft() Handles Button24.Click
 
         bit0value = "0" 'turn off right spooling motor
         bit2value = "1" 'turn on left spooling motor
 
         datacalc.Text = bit7value & bit6value & bit5value & bit4value & bit3value & bit2value & bit1value & bit0value
-        databits = BinToDec(Val(bit7value) & Val(bit6value) & Val(bit5value) & Val(bit4value) & Val(bit3value) & Val(bit2value) & Val(bit1value) & Val(bit0value))
+        databits = baseN2dec(Val(bit7value) & Val(bit6value) & Val(bit5value) & Val(bit4value) & Val(bit3value) & Val(bit2value) & Val(bit1value) & Val(bit0value), 2)
         TextBox1.Text = databits
         BufferOut(0) = 0 'The first byte is the report number (0)
         BufferOut(1) = databits
@@ -79,7 +79,7 @@ Partial Public Class frmUSB
     End Sub
 
 
-    Private Sub Button21_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
 
 
         If TextBox40.Text = "Un-Plugged" Then
@@ -542,7 +542,7 @@ itstopped:
         Button6.Enabled = True
         GroupBox3.Enabled = True
     End Sub
-    Private Sub GBBobbinHeight_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GBBobbinHeight_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GBBobbinHeight.TextChanged
 
         ' windsperlayerori uses Bwire, while the count used for winding uses GBWireSize1. Int
         ' drops any part turn. For example, 10 / 0.25 = 40, which gives a width of 10 and 350 / 40
@@ -558,7 +558,7 @@ itstopped:
 
     End Sub
 
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         If restrictwiremax.Checked = True Then
 
             ' The size grows only while below 0.3 and moves in 0.0125 steps. From 0.2875 one press
@@ -584,7 +584,7 @@ itstopped:
         calculatedlayers.Text = Format(Val(GBTotalWinds.Text) / Val(GBWindsPerLayer.Text), "00.000")
     End Sub
 
-    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         ' The size shrinks only while above 0.025. On the 0.0125 grid the smallest value reached
         ' is 0.0250.
         If Val(GBWireSize1.Text) > 0.025 Then
@@ -601,7 +601,7 @@ itstopped:
         calculatedlayers.Text = Format(Val(GBTotalWinds.Text) / Val(GBWindsPerLayer.Text), "00.000")
     End Sub
 
-    Private Sub GBWireSize1_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GBWireSize1_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GBWireSize1.TextChanged
 
         GBWindsPerLayer.Text = Int(Val(GBBobbinHeight.Text) / Val(GBWireSize1.Text))
 
@@ -610,7 +610,7 @@ itstopped:
     End Sub
 
 
-    Private Sub GBTotalWinds_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GBTotalWinds_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GBTotalWinds.TextChanged
 
 
         GBWindsPerLayer.Text = Int(Val(GBBobbinHeight.Text) / Val(GBWireSize1.Text))
@@ -621,7 +621,7 @@ itstopped:
 
     End Sub
 
-    Private Sub SpeedGB_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SpeedGB_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeedGB.TextChanged
 
         If restrictspeed.Checked = True Then
 

@@ -7,7 +7,7 @@ Partial Public Class frmUSB
     ''' write fails, for example when the key cannot be written, the presets already written stay in
     ''' place and the steps after the failed write do not run.
     ''' </summary>
-    Private Sub Button7_Click(sender As Object, e As EventArgs)
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
 
         ' Registry.SetValue needs the full hive name as the first path segment, and it creates any
         ' missing keys along the path. HKEY_CURRENT_USER keeps the presets per Windows user and

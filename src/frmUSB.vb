@@ -53,7 +53,7 @@ Partial Public Class frmUSB
     End Function
 
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
             ' ramppause and increments can be edited only while CheckBox1 is checked.
             ramppause.Enabled = True
@@ -65,7 +65,7 @@ Partial Public Class frmUSB
     End Sub
 
 
-    Private Sub play_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub play_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles play.Click
 
         Dim answer As Object
         If TextBox40.Text = "Un-Plugged" Then
@@ -310,7 +310,7 @@ guessit:
         Button12.Enabled = False
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         SaveBobbin.Show()
     End Sub
 
@@ -363,7 +363,7 @@ guessit:
     End Sub
 
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Dim answer As Object
         If ComboBox1.SelectedItem = "Nothing Saved Yet" Then
             MsgBox("There are no saved items to remove")
@@ -398,7 +398,7 @@ bypassit:
     End Sub
 
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         If regcount > 0 Then
             Dim temp As String
             temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "notes", Nothing)
@@ -419,7 +419,7 @@ bypassit:
             temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "BobbinLength", Nothing)
 
             BLength.Text = temp
-            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "resistance", Nothing)
+            temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "Resistance", Nothing)
 
             resistance.Text = temp
             temp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder\" & ComboBox1.SelectedItem, "ramppause", Nothing)
@@ -479,7 +479,7 @@ bypassit:
 
     End Sub
 
-    Private Sub goright()
+    Private Sub goright() Handles Button25.Click
 
         bit0value = "1"
 
@@ -489,7 +489,7 @@ bypassit:
         ' and databits is 5.
         datacalc.Text = bit7value & bit6value & bit5value & bit4value & bit3value & bit2value & bit1value & bit0value
 
-        databits = BinToDec(Val(bit7value) & Val(bit6value) & Val(bit5value) & Val(bit4value) & Val(bit3value) & Val(bit2value) & Val(bit1value) & Val(bit0value))
+        databits = baseN2dec(Val(bit7value) & Val(bit6value) & Val(bit5value) & Val(bit4value) & Val(bit3value) & Val(bit2value) & Val(bit1value) & Val(bit0value), 2)
 
         TextBox1.Text = databits
 
@@ -506,5 +506,138 @@ bypassit:
 
     End Sub
 
+    Private regcount, windings, countup, commanddone As Object
+    Dim BufferIn(64) As Byte
+    Dim btByte(3) As Byte
+    Private XstepByte1, XstepByte2, XstepByte3, XstepByte4, YstepByte1, YstepByte2, YstepByte3, YstepByte4 As Byte
+    Private XFreqByte1, XFreqByte2, XFreqByte3, XFreqByte4, YFreqByte1, YFreqByte2, YFreqByte3, YFreqByte4 As Byte
+
+    Private Sub frmUSB_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ConnectToHID(Me)
+        enreg()
+        ' The pickup chosen last time; when none was stored the current selection stays.
+        ComboBox1.SelectedItem = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\Mini Coil Winder", "LastSelected", ComboBox1.SelectedItem)
+    End Sub
+
+    Private Sub frmUSB_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        DisconnectFromHID()
+    End Sub
+
+    Public Sub OnPlugged(ByVal pHandle As Integer)
+        If hidGetVendorID(pHandle) = VendorID And hidGetProductID(pHandle) = ProductID Then TextBox40.Text = "Plugged"
+    End Sub
+
+    Public Sub OnUnplugged(ByVal pHandle As Integer)
+        If hidGetVendorID(pHandle) = VendorID And hidGetProductID(pHandle) = ProductID Then TextBox40.Text = "Un-Plugged"
+    End Sub
+
+    Public Sub OnRead(ByVal pHandle As Integer)
+        If hidRead(pHandle, BufferIn(0)) = False Then Exit Sub
+        If BufferIn(1) = 2 Then
+            ' The firmware answer, major and minor: 1.5 or later lets winding start.
+            If BufferIn(2) > 1 Or (BufferIn(2) = 1 And BufferIn(3) >= 5) Then firmware = 1 Else firmware = 0
+            replytype = 1
+        End If
+    End Sub
+
+    Private Sub checkfirmware()
+        ' Bit 7 alone asks the winder for its firmware version; OnRead takes the answer.
+        replytype = 2
+        BufferOut(0) = 0
+        BufferOut(1) = 128
+        hidWriteEx(VendorID, ProductID, BufferOut(0))
+        Dim waited As Integer = 0
+        Do While replytype = 2 And waited < 2000
+            Delay(10)
+            waited = waited + 10
+        Loop
+    End Sub
+
+    Private Sub mmtoawg()
+        ' The nearest gauge to the wire in Bwire: gauge n is 0.127 mm x 92 ^ ((36 - n) / 39) across.
+        awgin.Text = Round(36 - 39 * Log(Val(Bwire.Text) / 0.127) / Log(92))
+    End Sub
+
+    Private Sub LongToBytes(ByVal value As Long)
+        ' Lowest byte first.
+        btByte = BitConverter.GetBytes(CInt(value))
+    End Sub
+
+    Private Sub calcit()
+        ' The spindle steps at basespeed; the feeder's rate is scaled so that both axes finish
+        ' together, or is basespeed when the spindle does not turn.
+        Y_speed.Text = Val(basespeed.Text)
+        If Val(ypulses.Text) = 0 Then
+            X_Speed.Text = Val(basespeed.Text)
+        Else
+            X_Speed.Text = Val(basespeed.Text) * Val(xpulses.Text) / Val(ypulses.Text)
+        End If
+        XssFreqRAW.Text = Val(X_Speed.Text) * 2251800 / 65536
+        YssFreqRAW.Text = Val(Y_speed.Text) * 2251800 / 65536
+
+        LongToBytes(Val(xpulses.Text))
+        XstepByte1 = btByte(0)
+        XstepByte2 = btByte(1)
+        XstepByte3 = btByte(2)
+        XstepByte4 = btByte(3)
+
+        LongToBytes(Val(ypulses.Text))
+        YstepByte1 = btByte(0)
+        YstepByte2 = btByte(1)
+        YstepByte3 = btByte(2)
+        YstepByte4 = btByte(3)
+
+        LongToBytes(Val(XssFreqRAW.Text))
+        XFreqByte1 = btByte(0)
+        XFreqByte2 = btByte(1)
+        XFreqByte3 = btByte(2)
+        XFreqByte4 = btByte(3)
+
+        LongToBytes(Val(YssFreqRAW.Text))
+        YFreqByte1 = btByte(0)
+        YFreqByte2 = btByte(1)
+        YFreqByte3 = btByte(2)
+        YFreqByte4 = btByte(3)
+    End Sub
+
+    Private Sub sendit()
+        ' One command report: the control bits, the feeder and spindle steps, their frequency words,
+        ' then the ramp pause and increments.
+        datacalc.Text = bit7value & bit6value & bit5value & bit4value & bit3value & bit2value & bit1value & bit0value
+        databits = baseN2dec(Val(bit7value) & Val(bit6value) & Val(bit5value) & Val(bit4value) & Val(bit3value) & Val(bit2value) & Val(bit1value) & Val(bit0value), 2)
+        TextBox1.Text = databits
+        BufferOut(0) = 0
+        BufferOut(1) = CByte(databits)
+        Dim steps() As Byte = {XstepByte1, XstepByte2, XstepByte3, XstepByte4, YstepByte1, YstepByte2, YstepByte3, YstepByte4,
+            XFreqByte1, XFreqByte2, XFreqByte3, XFreqByte4, YFreqByte1, YFreqByte2, YFreqByte3, YFreqByte4}
+        steps.CopyTo(BufferOut, 2)
+        BitConverter.GetBytes(CInt(Val(ramppause.Text))).CopyTo(BufferOut, 18)
+        BitConverter.GetBytes(CInt(Val(increments.Text))).CopyTo(BufferOut, 22)
+        hidWriteEx(VendorID, ProductID, BufferOut(0))
+    End Sub
+
+    Private Sub Delay(ByVal ms As Integer)
+        Dim watch As Stopwatch = Stopwatch.StartNew()
+        Do While watch.ElapsedMilliseconds < ms
+            Windows.Forms.Application.DoEvents()
+            System.Threading.Thread.Sleep(1)
+        Loop
+    End Sub
+
+    Private Sub jumptozero()
+        ' A feeder-only move back over the travel shown in Fpos.
+        If Val(Fpos.Text) > 0 Then bit0value = "0" Else bit0value = "1"
+        xpulses.Text = Format(Abs(Val(Fpos.Text)) / Val(stepmm.Text), "00000")
+        ypulses.Text = "0"
+        If Val(xpulses.Text) > 0 Then
+            commanddone = 0
+            calcit()
+            sendit()
+            Do While commanddone = 0
+                Windows.Forms.Application.DoEvents()
+            Loop
+        End If
+        Fpos.Text = "00.0000"
+    End Sub
 
 End Class
