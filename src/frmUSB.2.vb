@@ -413,6 +413,7 @@ forever:
         Do
 
             Application.DoEvents()
+            If stopit = 1 Then GoTo itstopped
             If zerowindingsonstart.Checked = True Then
                 If Val(GBwindscomplete.Text) = Val(GBTotalWinds.Text) Then
                     GoTo itended
@@ -430,6 +431,7 @@ forever:
                     pausetype = 1
                     pauseit = 1
                     Button19.Image = My.Resources.resume
+                    Button19.Enabled = True
 
                     ' This waits until pauseit is cleared elsewhere. A stop during the pause
                     ' leaves without return-to-zero.
@@ -480,6 +482,7 @@ forever:
                     pauseit = 1
 
                     Button19.Image = My.Resources.resume
+                    Button19.Enabled = True
 
                     Do While pauseit = 1
                         Application.DoEvents()

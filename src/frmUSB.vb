@@ -537,7 +537,52 @@ bypassit:
             ' The firmware answer, major and minor: 1.5 or later lets winding start.
             If BufferIn(2) > 1 Or (BufferIn(2) = 1 And BufferIn(3) >= 5) Then firmware = 1 Else firmware = 0
             replytype = 1
+        ElseIf BufferIn(1) = 1 Then
+            ' Progress: spindle and feeder steps since the last report, the feeder's direction, the
+            ' spindle's steps per second, and whether the move has ended.
+            commanddone = BufferIn(15)
+            If BufferIn(10) = 1 Then
+                Fpos.Text = Format(Val(Fpos.Text) + BitConverter.ToInt32(BufferIn, 6) * Val(stepmm.Text), "00.0000")
+            Else
+                Fpos.Text = Format(Val(Fpos.Text) - BitConverter.ToInt32(BufferIn, 6) * Val(stepmm.Text), "00.0000")
+            End If
+            If itisrunning = 1 Then
+                ' Whole winds of stepsrev steps; the rest of a wind waits for the next report, and
+                ' nothing is left over once a move has ended.
+                windings = windings + BitConverter.ToInt32(BufferIn, 2)
+                Dim winds As Integer = Int(windings / Val(stepsrev.Text))
+                windings = windings - winds * Val(stepsrev.Text)
+                If commanddone = 1 Then windings = 0
+                GBwindscomplete.Text = Format(Val(GBwindscomplete.Text) + winds, "0000000")
+                counterGB = counterGB + winds
+                GBRPM.Text = Format(BitConverter.ToInt32(BufferIn, 11) * 60 / Val(stepsrev.Text), "0000")
+                ' The winding loop flips bit0value at each layer; a report with no steps turns the
+                ' feeder of the running move.
+                If commanddone = 0 And BufferIn(10) <> Val(bit0value) Then
+                    Dim turn(64) As Byte
+                    turn(1) = (BufferOut(1) And 254) Or Val(bit0value)
+                    hidWriteEx(VendorID, ProductID, turn(0))
+                End If
+            End If
         End If
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button12.Click
+        ' STOP: the routines end on stopit, and a report with no steps and the run bits off halts
+        ' the winder and drops what it has queued.
+        stopit = 1
+        bit5value = "0"
+        bit6value = "0"
+        xpulses.Text = "0"
+        ypulses.Text = "0"
+        calcit()
+        sendit()
+    End Sub
+
+    Private Sub Button19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button19.Click
+        ' Resume after a pause at the end of a layer.
+        pauseit = 0
+        Button19.Enabled = False
     End Sub
 
     Private Sub checkfirmware()

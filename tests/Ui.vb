@@ -14,7 +14,9 @@ Friend Module Ui
         If fresh Then Registry.CurrentUser.DeleteSubKeyTree(Key, False)
         Environment.SetEnvironmentVariable("WINDER_UNPLUGGED", If(unplugged, "1", Nothing))
         Environment.SetEnvironmentVariable("WINDER_FIRMWARE", firmware)
-        Environment.SetEnvironmentVariable("WINDER_SPEED", "20")
+        Environment.SetEnvironmentVariable("WINDER_SPEED", "10")
+        ' A failure inside a handler then fails the test instead of opening Mono's error dialog.
+        Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
         Winder = New IO.StringWriter
         Console.SetOut(Winder)
         Dim f As frmUSB = Global.VALRARA.My.MyProject.Forms.frmUSB
@@ -39,10 +41,12 @@ Friend Module Ui
     ' once they are used up); returns the texts of those boxes.
     Friend Function Answering(ByVal job As Action, ParamArray buttons() As String) As List(Of String)
         Dim seen As New List(Of String)
+        Dim answered As New HashSet(Of Form)
         Dim answers As New Queue(Of String)(buttons)
         Dim t As Timer = EveryTick(
             Sub()
-                For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Modal).ToList()
+                For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Modal And Not answered.Contains(o) And o.Controls.OfType(Of Button).Any()).ToList()
+                    answered.Add(box)
                     seen.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
                     Dim name As String = If(answers.Count > 0, answers.Dequeue(), "OK")
                     box.Controls.OfType(Of Button).First(Function(b) b.Text = name).PerformClick()
