@@ -82,9 +82,10 @@ Public Class Winder
         Return word * 65536.0 / 2251800.0
     End Function
 
-    ' Moves the motors by the time gone since the last tick; a tick ends with its move at most.
+    ' Moves the motors by the time gone since the last tick, 50 ms at most, so that the program
+    ' hears from it often; a tick ends with its move at most.
     Private Sub clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles clock.Tick
-        Dim seconds As Double = watch.Elapsed.TotalSeconds * speed
+        Dim seconds As Double = Math.Min(watch.Elapsed.TotalSeconds, 0.05) * speed
         watch.Restart()
         If current Is Nothing Then
             If queue.Count = 0 Then
