@@ -2,13 +2,7 @@ Imports Microsoft.Win32
 
 ' Jobs 1-9: start, the pickup profiles in the registry, and the winding calculations.
 Public Class PickupTests
-    Implements IDisposable
-
-    Private f As frmUSB
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If f IsNot Nothing Then f.Close()
-    End Sub
+    Inherits FormTest
 
     <Fact>
     Public Sub Start_connects_and_shows_nothing_saved_on_a_first_run()

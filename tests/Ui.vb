@@ -64,3 +64,14 @@ Friend Module Ui
         Loop
     End Sub
 End Module
+
+' Closes the form that a test opened.
+Public MustInherit Class FormTest
+    Implements IDisposable
+
+    Friend f As frmUSB
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If f IsNot Nothing Then f.Close()
+    End Sub
+End Class

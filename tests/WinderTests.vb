@@ -1,12 +1,6 @@
 ' Jobs 13-15: Play and the jog buttons through the winder stand-in, and the number-base conversion.
 Public Class WinderTests
-    Implements IDisposable
-
-    Private f As frmUSB
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If f IsNot Nothing Then f.Close()
-    End Sub
+    Inherits FormTest
 
     <Fact>
     Public Sub Play_confirmed_sends_a_feeder_move_then_five_notes_in_turn()

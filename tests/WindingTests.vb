@@ -1,12 +1,6 @@
 ' Jobs 10-12: winding runs counted from the winder's reports, layer by layer, pause and STOP.
 Public Class WindingTests
-    Implements IDisposable
-
-    Private f As frmUSB
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If f IsNot Nothing Then f.Close()
-    End Sub
+    Inherits FormTest
 
     ' A pickup of the given winds at 10 winds a layer (pitch 0.025 mm, 2 feeder steps a wind).
     Private Sub OpenPickup(ByVal winds As String, Optional firmware As String = "1.5")
@@ -91,6 +85,19 @@ Public Class WindingTests
     Public Sub Stop_mid_run_halts_the_winder_and_skips_return_to_zero()
         OpenPickup("3000")
         f.returntozero.Checked = True
+        StartAndStopAfterTheFirstWind()
+        Assert.InRange(Val(f.GBwindscomplete.Text), 1, 100)
+    End Sub
+
+    <Fact>
+    Public Sub Stop_during_a_layer_move_ends_the_layer_by_layer_run()
+        OpenPickup("30")
+        f.rampeachlayer.Checked = True
+        StartAndStopAfterTheFirstWind()
+        Assert.InRange(Val(f.GBwindscomplete.Text), 1, 9)
+    End Sub
+
+    Private Sub StartAndStopAfterTheFirstWind()
         Dim stopped As Boolean = False
         Dim t As Timer = EveryTick(
             Sub()
@@ -102,7 +109,6 @@ Public Class WindingTests
         t.Dispose()
         Assert.Single(Told("stop"))
         Assert.Single(Told("move feeder"))
-        Assert.InRange(Val(f.GBwindscomplete.Text), 1, 100)
         AssertButtonsBack()
     End Sub
 
