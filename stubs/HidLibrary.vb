@@ -14,14 +14,14 @@ Public Module HidLibrary
     Private device As Winder
     Private ReadOnly pending As New System.Collections.Generic.Queue(Of Byte())
 
-    ' Connects the host form: the winder is plugged in when its settings say so.
+    ' Connects the host form and tells it whether the winder is plugged in, as its settings say.
     Public Sub ConnectToHID(ByVal hostForm As Object)
         DisconnectFromHID()
         host = hostForm
         pending.Clear()
         device = New Winder()
         AddHandler device.InputReport, AddressOf OnInputReport
-        If device.Plugged Then host.OnPlugged(Winder.DeviceHandle)
+        If device.Plugged Then host.OnPlugged(Winder.DeviceHandle) Else host.OnUnplugged(Winder.DeviceHandle)
     End Sub
 
     Public Sub DisconnectFromHID()
