@@ -74,7 +74,8 @@ Public Class SaveBobbin
 
     End Sub
     ''' <summary>
-    ''' Asks once for each subkey whose name equals the entered text; only No sets passit, while Yes
+    ''' Asks once for each subkey whose name equals the entered text, in any letter case, as the
+    ''' registry matches key names; only No sets passit, while Yes
     ''' leaves it 0 so the entry is overwritten.
     ''' </summary>
     Private Sub PrintKeys(ByVal rkey As Microsoft.Win32.RegistryKey)
@@ -82,7 +83,7 @@ Public Class SaveBobbin
         Dim s As String
         Dim reply As Object
         For Each s In sname
-            If s = TextBox1.Text Then
+            If LCase(s) = LCase(TextBox1.Text) Then
                 reply = MessageBox.Show(TextBox1.Text + " already exists, do you want to overwrite?", "***** Warning *****", System.Windows.Forms.MessageBoxButtons.YesNo)
                 If reply = Windows.Forms.DialogResult.No Then
                     passit = 1

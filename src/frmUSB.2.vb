@@ -601,6 +601,7 @@ itstopped:
 
         End If
 
+        calcwidth.Text = Format(Val(GBWindsPerLayer.Text) * Val(GBWireSize1.Text), "0.00")
         calculatedlayers.Text = Format(Val(GBTotalWinds.Text) / Val(GBWindsPerLayer.Text), "00.000")
     End Sub
 
