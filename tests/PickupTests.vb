@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-' Jobs 1-9: start, the pickup profiles in the registry, and the winding calculations.
+' Start, the pickup profiles in the registry, and the winding calculations.
 Public Class PickupTests
     Inherits FormTest
 

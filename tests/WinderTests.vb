@@ -1,4 +1,4 @@
-' Jobs 13-15: Play and the jog buttons through the winder stand-in, and the number-base conversion.
+' Play and the jog buttons through the winder stand-in, and the number-base conversion.
 Public Class WinderTests
     Inherits FormTest
 

@@ -1,4 +1,4 @@
-' Jobs 10-12: winding runs counted from the winder's reports, layer by layer, pause and STOP.
+' Winding runs counted from the winder's reports, layer by layer, pause and STOP.
 Public Class WindingTests
     Inherits FormTest
 
