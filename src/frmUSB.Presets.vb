@@ -18,13 +18,13 @@ Partial Public Class frmUSB
         ' instead of returning Nothing. Moving this open ahead of that write would pass Nothing to
         ' PrintKeys on a first run, and the Close below would then throw. No writable flag is
         ' passed, so the key is opened read-only.
-        Dim keyToWatch As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\CyvaLor\Mini Coil Winder\")
+        Dim rkey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\CyvaLor\Mini Coil Winder\")
 
-        PrintKeys(keyToWatch)
+        PrintKeys(rkey)
 
         ' PrintKeys receives this open key, so the key is closed only after that call returns. The
         ' writes below do not use this handle.
-        keyToWatch.Close()
+        rkey.Close()
 
 
         ' Writing an existing value overwrites it. Running this again resets every preset below to
