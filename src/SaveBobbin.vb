@@ -79,10 +79,9 @@ Public Class SaveBobbin
     ''' leaves it 0 so the entry is overwritten.
     ''' </summary>
     Private Sub PrintKeys(ByVal rkey As Microsoft.Win32.RegistryKey)
-        Dim sname() As String = rkey.GetSubKeyNames()
         Dim s As String
         Dim reply As Object
-        For Each s In sname
+        For Each s In rkey.GetSubKeyNames()
             If LCase(s) = LCase(TextBox1.Text) Then
                 reply = MessageBox.Show(TextBox1.Text + " already exists, do you want to overwrite?", "***** Warning *****", System.Windows.Forms.MessageBoxButtons.YesNo)
                 If reply = Windows.Forms.DialogResult.No Then

@@ -496,7 +496,7 @@ bypassit:
 
         ' The first buffer byte is 0 and the command byte follows it.
         BufferOut(0) = 0
-        BufferOut(1) = CByte(databits)
+        BufferOut(1) = databits
 
         hidWriteEx(VendorID, ProductID, BufferOut(0))
         ' Bit 2 is cleared after the write so later commands built from the bit values do not
@@ -652,7 +652,7 @@ bypassit:
         databits = baseN2dec(Val(bit7value) & Val(bit6value) & Val(bit5value) & Val(bit4value) & Val(bit3value) & Val(bit2value) & Val(bit1value) & Val(bit0value), 2)
         TextBox1.Text = databits
         BufferOut(0) = 0
-        BufferOut(1) = CByte(databits)
+        BufferOut(1) = databits
         Dim steps() As Byte = {XstepByte1, XstepByte2, XstepByte3, XstepByte4, YstepByte1, YstepByte2, YstepByte3, YstepByte4,
             XFreqByte1, XFreqByte2, XFreqByte3, XFreqByte4, YFreqByte1, YFreqByte2, YFreqByte3, YFreqByte4}
         steps.CopyTo(BufferOut, 2)
